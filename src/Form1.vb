@@ -37,27 +37,31 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Entry that needs an access code. This handler has no Try, so a failure in SetText or
-    ''' Process.Start is not turned into an error box here.
+    ''' Entry that needs an access code. A failure in SetText or Process.Start shows the error box,
+    ''' as in the other handlers.
     ''' </summary>
     Private Sub lnkLbl1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkLbl1.LinkClicked
-        ' Every button other than Left, including the middle one, falls through to the copy
-        ' branch.
-        If e.Button = Windows.Forms.MouseButtons.Left Then
-            MsgBox("MSDE2000SP4下载地址为百度网盘链接，链接如果失效请联系我" & vbNewLine & "按下确定按钮，提取码自动复制，打开链接后粘贴即可", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "提示")
-            ' Runs only after the modal hint is closed, so the code is on the clipboard just
-            ' before the share page opens and is ready to paste.
-            My.Computer.Clipboard.SetText("CODE1")
-            strURL = "http://pan.baidu.com/s/example-msde2000"
-            Process.Start(strURL)
-        Else
-            '复制信息
-            MsgBox("下载地址已复制" & vbNewLine & "提取码为：CODE1", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "提示")
-            ' The link is repeated as a literal because this branch never sets strURL; keep it
-            ' identical to the one above. Only the link is copied, and the code appears only in
-            ' the message text.
-            My.Computer.Clipboard.SetText("http://pan.baidu.com/s/example-msde2000")
-        End If
+        Try
+            ' Every button other than Left, including the middle one, falls through to the copy
+            ' branch.
+            If e.Button = Windows.Forms.MouseButtons.Left Then
+                MsgBox("MSDE2000SP4下载地址为百度网盘链接，链接如果失效请联系我" & vbNewLine & "按下确定按钮，提取码自动复制，打开链接后粘贴即可", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "提示")
+                ' Runs only after the modal hint is closed, so the code is on the clipboard just
+                ' before the share page opens and is ready to paste.
+                My.Computer.Clipboard.SetText("CODE1")
+                strURL = "http://pan.baidu.com/s/example-msde2000"
+                Process.Start(strURL)
+            Else
+                '复制信息
+                MsgBox("下载地址已复制" & vbNewLine & "提取码为：CODE1", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "提示")
+                ' The link is repeated as a literal because this branch never sets strURL; keep it
+                ' identical to the one above. Only the link is copied, and the code appears only in
+                ' the message text.
+                My.Computer.Clipboard.SetText("http://pan.baidu.com/s/example-msde2000")
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "错误")
+        End Try
 
     End Sub
 
@@ -557,9 +561,8 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Entry on the Others tab that needs an access code. Unlike lnkLbl1 the steps run inside the
-    ''' Try, so a clipboard or launch failure shows the error box. strURL is set before the branch,
-    ''' so the copy branch can read it.
+    ''' Entry on the Others tab that needs an access code. Unlike lnkLbl1, strURL is set before the
+    ''' branch, so the copy branch can read it.
     ''' </summary>
     Private Sub LinkLabel33_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel33.LinkClicked
         strURL = "http://pan.baidu.com/s/example-sql70"
@@ -692,23 +695,26 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Same flow as lnkLbl1, also without a Try. strURL is written only on a left click.
+    ''' Same flow as lnkLbl1, also inside a Try. strURL is written only on a left click.
     ''' </summary>
     Private Sub LinkLabel38_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel38.LinkClicked
-
-        If e.Button = Windows.Forms.MouseButtons.Left Then
-            MsgBox("采用MSDN的SQL 2008R2 企业版+SP3补丁封装" & vbNewLine & "按下确定按钮，提取码自动复制，打开链接后粘贴即可", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "提示")
-            ' Set after the hint is closed and before the share page opens.
-            My.Computer.Clipboard.SetText("CODE3")
-            strURL = "https://yunpan.cn/example-sql2008r2sp3"
-            Process.Start(strURL)
-        Else
-            '复制信息
-            MsgBox("下载地址已复制" & vbNewLine & "提取码为：CODE3", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "提示")
-            ' Must match the literal assigned to strURL above, because this branch does not set
-            ' it.
-            My.Computer.Clipboard.SetText("https://yunpan.cn/example-sql2008r2sp3")
-        End If
+        Try
+            If e.Button = Windows.Forms.MouseButtons.Left Then
+                MsgBox("采用MSDN的SQL 2008R2 企业版+SP3补丁封装" & vbNewLine & "按下确定按钮，提取码自动复制，打开链接后粘贴即可", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "提示")
+                ' Set after the hint is closed and before the share page opens.
+                My.Computer.Clipboard.SetText("CODE3")
+                strURL = "https://yunpan.cn/example-sql2008r2sp3"
+                Process.Start(strURL)
+            Else
+                '复制信息
+                MsgBox("下载地址已复制" & vbNewLine & "提取码为：CODE3", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "提示")
+                ' Must match the literal assigned to strURL above, because this branch does not set
+                ' it.
+                My.Computer.Clipboard.SetText("https://yunpan.cn/example-sql2008r2sp3")
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "错误")
+        End Try
     End Sub
 
     Private Sub TabPage1_Click(sender As System.Object, e As System.EventArgs) Handles TabPage1.Click

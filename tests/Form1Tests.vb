@@ -143,11 +143,12 @@ Public Class Form1Tests
             Sub(window)
                 Environment.SetEnvironmentVariable("PATH", Path.GetTempPath() & "no-such-folder")
                 ClickEntry(window, "LinkLabel2", MouseButtons.Left)
+                ClickEntry(window, "lnkLbl1", MouseButtons.Left)
                 Assert.Empty(Opened(0))
                 Environment.SetEnvironmentVariable("PATH", stubs & Path.PathSeparator & searchPath)
                 ClickEntry(window, "LinkLabel2", MouseButtons.Left)
                 Assert.Equal({"ed2k://|file|sc_sql_2000a_ent.iso|476887040|1F224F6D9C757492E2388A55504E5266|/"}, Opened(1))
             End Sub)
-        Assert.Equal({"提示", "错误"}, boxes)
+        Assert.Equal({"提示", "错误", "提示", "错误"}, boxes)
     End Sub
 End Class
